@@ -211,10 +211,10 @@ Public Class SolriVik
                 salFlag = "16"
                 ' A store-specific terms file wins over the shared Terms.rtf. If neither file
                 ' exists, the terms cell is left as designed.
-                If File.Exists(HttpContext.Current.Request.MapPath("\shopaid\popages\Terms\" & Print_StoreCode & ".rtf")) = True Then
-                    PODetail.cellTeamsAndConditions.LoadFile(HttpContext.Current.Request.MapPath("\shopaid\popages\Terms\" & Print_StoreCode & ".rtf"))
-                ElseIf (File.Exists(HttpContext.Current.Request.MapPath("\shopaid\popages\Terms\Terms.rtf")) = True) Then
-                    PODetail.cellTeamsAndConditions.LoadFile(HttpContext.Current.Request.MapPath("\shopaid\popages\Terms\Terms.rtf"))
+                If File.Exists(HttpContext.Current.Request.MapPath("/shopaid/popages/Terms/" & Print_StoreCode & ".rtf")) = True Then
+                    PODetail.cellTeamsAndConditions.LoadFile(HttpContext.Current.Request.MapPath("/shopaid/popages/Terms/" & Print_StoreCode & ".rtf"))
+                ElseIf (File.Exists(HttpContext.Current.Request.MapPath("/shopaid/popages/Terms/Terms.rtf")) = True) Then
+                    PODetail.cellTeamsAndConditions.LoadFile(HttpContext.Current.Request.MapPath("/shopaid/popages/Terms/Terms.rtf"))
                 End If
                 Result = PODetail
 

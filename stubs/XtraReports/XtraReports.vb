@@ -8,18 +8,11 @@ Imports DevExpress.XtraPrinting
 Namespace DevExpress.XtraReports.UI
 
     Public Class XtraReport
-        Inherits Component
-        Implements ISupportInitialize
+        Inherits XRControl
 
         Public ReadOnly Property Bands As New List(Of Band)
         Public Property Margins As Printing.Margins
         Public Property Version As String
-
-        Public Sub BeginInit() Implements ISupportInitialize.BeginInit
-        End Sub
-
-        Public Sub EndInit() Implements ISupportInitialize.EndInit
-        End Sub
     End Class
 
     Public Class XRControl
@@ -46,9 +39,9 @@ Namespace DevExpress.XtraReports.UI
     End Class
 
     Public Class StylePriority
-        Public Property UseBorders As Boolean = True
-        Public Property UseFont As Boolean = True
-        Public Property UseTextAlignment As Boolean = True
+        Public Property UseBorders As Boolean
+        Public Property UseFont As Boolean
+        Public Property UseTextAlignment As Boolean
     End Class
 
     Public Class XRBinding

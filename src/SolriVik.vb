@@ -32,7 +32,7 @@ Public Class SolriVik
     Dim ParentFolderName As String
     Dim ParamTable As Hashtable
     Dim Result As Object
-    Public Shared Precision As String
+    <ThreadStatic> Public Shared Precision As String
     ''' <summary>
     ''' StoreCode, TransactionDate, TransactionNumber, TransactionSeries and IsPending must be set
     ''' before calling. Any failure, including an order with no record, is rethrown as an
@@ -56,7 +56,7 @@ Public Class SolriVik
             ' Formatting to text and assigning back to a Date drops any time of day, so PODate is
             ' sent at midnight.
             Print_TransactionDate = Format$(Print_TransactionDate, "yyyy-MM-dd")
-            ' Precision is Shared, so every instance sees this value. It must be set before the
+            ' Precision is per thread, so prints that run at once keep their own. It must be set before the
             ' header and detail fetches and before the grand total is formatted.
             SolriVik.Precision = tls.GetPrecision4XtraReports(Con, False, Print_StoreCode, False, Nothing, False, Nothing)
             salFlag = "3"

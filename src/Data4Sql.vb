@@ -14,16 +14,7 @@ Namespace Global.Fennoren.Shopaid.Data4Sql
         Public Property StoreAbbrevation As String
 
         Public Sub New(ByVal Filter As String, ByVal Con As DbConnection)
-            Dim Row As DataRow = Rows4Sql.FirstRow("Store", Filter, Con)
-            StoreBrandName = Convert.ToString(Row("StoreBrandName"))
-            Address1 = Convert.ToString(Row("Address1"))
-            Address2 = Convert.ToString(Row("Address2"))
-            Address3 = Convert.ToString(Row("Address3"))
-            Pincode = Convert.ToString(Row("Pincode"))
-            LandLine = Convert.ToString(Row("LandLine"))
-            Mobile = Convert.ToString(Row("Mobile"))
-            TINNumber = Convert.ToString(Row("TINNumber"))
-            StoreAbbrevation = Convert.ToString(Row("StoreAbbrevation"))
+            Rows4Sql.Fill(Me, "Store", Filter, Con)
         End Sub
     End Class
 
@@ -40,15 +31,7 @@ Namespace Global.Fennoren.Shopaid.Data4Sql
         Public Property TDTINNumber As String
 
         Public Sub New(ByVal Filter As String, ByVal Con As DbConnection)
-            Dim Row As DataRow = Rows4Sql.FirstRow("Supplier", Filter, Con)
-            SPAddress1 = Convert.ToString(Row("SPAddress1"))
-            SPAddress2 = Convert.ToString(Row("SPAddress2"))
-            SPAddress3 = Convert.ToString(Row("SPAddress3"))
-            SPCity = Convert.ToInt32(Row("SPCity"))
-            SPPinCode = Convert.ToString(Row("SPPinCode"))
-            SPLandLine = Convert.ToString(Row("SPLandLine"))
-            SPMobile = Convert.ToString(Row("SPMobile"))
-            TDTINNumber = Convert.ToString(Row("TDTINNumber"))
+            Rows4Sql.Fill(Me, "Supplier", Filter, Con)
         End Sub
     End Class
 
@@ -57,7 +40,7 @@ Namespace Global.Fennoren.Shopaid.Data4Sql
         Public Property CityName As String
 
         Public Sub New(ByVal Filter As String, ByVal Con As DbConnection)
-            CityName = Convert.ToString(Rows4Sql.FirstRow("City", Filter, Con)("CityName"))
+            Rows4Sql.Fill(Me, "City", Filter, Con)
         End Sub
     End Class
 
@@ -72,15 +55,18 @@ Namespace Global.Fennoren.Shopaid.Data4Sql
     End Class
 
     Friend Module Rows4Sql
-        ' The first row of the table where the filter, given SQL, holds.
-        Friend Function FirstRow(ByVal TableName As String, ByVal Filter As String, ByVal Con As DbConnection) As DataRow
+        ' Sets each property of the target from the column of the same name, in the first row of the
+        ' table where the filter, given SQL, holds. A null column gives an empty text.
+        Friend Sub Fill(ByVal Target As Object, ByVal TableName As String, ByVal Filter As String, ByVal Con As DbConnection)
             Dim Cmd As DbCommand = Con.CreateCommand()
             Cmd.CommandText = "SELECT * FROM " & TableName & " WHERE " & Filter
             Dim Table As New DataTable
             Using Reader As DbDataReader = Cmd.ExecuteReader()
                 Table.Load(Reader)
             End Using
-            Return Table.Rows(0)
-        End Function
+            For Each Column As Reflection.PropertyInfo In Target.GetType().GetProperties()
+                Column.SetValue(Target, Convert.ChangeType(Table.Rows(0)(Column.Name), Column.PropertyType))
+            Next
+        End Sub
     End Module
 End Namespace

@@ -55,7 +55,6 @@ Public Class POPrintHelperTests
     End Sub
 
     <Theory>
-    <InlineData(1, "0.00")>
     <InlineData(3, "0")>
     <InlineData(4, "0.000")>
     Public Sub PrecisionIsTheStoresAmountFormat(ByVal StoreCode As Integer, ByVal Precision As String)

@@ -42,7 +42,7 @@ Public Class SolriVik
         Dim StoreName, POHeader, ItemData As String
         Dim City As City
         Dim Store As Store
-        Dim Suuplier As Supplier
+        Dim Supplier As Supplier
         StoreName = ""
         Dim salFlag As String = ""
         Try
@@ -138,46 +138,46 @@ Public Class SolriVik
                 End If
                 ' Single quotes are doubled because the supplier code sits inside a quoted filter
                 ' string.
-                Suuplier = New Supplier("SupplierCode='" & Replace(Convert.ToString(POHeaderTable.Tables(0).Rows(0)("SupplierCode")), "'", "''") & "'", Con)
+                Supplier = New Supplier("SupplierCode='" & Replace(Convert.ToString(POHeaderTable.Tables(0).Rows(0)("SupplierCode")), "'", "''") & "'", Con)
 
                 salFlag = "12"
                 PODetail.cellSupplierCode.Text = POHeaderTable.Tables(0).Rows(0)("SupplierName")
                 PODetail.cellVendorName.Text = POHeaderTable.Tables(0).Rows(0)("SupplierName")
                 Dim SupplierAddress As New StringBuilder
-                If Suuplier.SPAddress1 <> String.Empty Then
-                    SupplierAddress.Append(Suuplier.SPAddress1 + "," + vbCrLf)
+                If Supplier.SPAddress1 <> String.Empty Then
+                    SupplierAddress.Append(Supplier.SPAddress1 + "," + vbCrLf)
                 End If
-                If Suuplier.SPAddress2 <> String.Empty Then
-                    SupplierAddress.Append(Suuplier.SPAddress2 + "," + vbCrLf)
+                If Supplier.SPAddress2 <> String.Empty Then
+                    SupplierAddress.Append(Supplier.SPAddress2 + "," + vbCrLf)
                 End If
-                If Suuplier.SPAddress3 <> String.Empty Then
-                    SupplierAddress.Append(Suuplier.SPAddress3 + "," + vbCrLf)
+                If Supplier.SPAddress3 <> String.Empty Then
+                    SupplierAddress.Append(Supplier.SPAddress3 + "," + vbCrLf)
                 End If
                 ' A city code of 0 means no city, so the city and pincode line is left out
                 ' entirely.
-                If Suuplier.SPCity <> 0 Then
-                    City = New City("CityCode=" & Suuplier.SPCity, Con)
-                    SupplierAddress.Append(City.CityName + "-" + Suuplier.SPPinCode + vbCrLf)
+                If Supplier.SPCity <> 0 Then
+                    City = New City("CityCode=" & Supplier.SPCity, Con)
+                    SupplierAddress.Append(City.CityName + "-" + Supplier.SPPinCode + vbCrLf)
                 End If
                 PODetail.cellSupplierAdd.Text = SupplierAddress.ToString
                 salFlag = "12"
-                If Suuplier.SPLandLine <> "" Then
-                    PODetail.cellSupplierPhone.Text = Suuplier.SPLandLine
+                If Supplier.SPLandLine <> "" Then
+                    PODetail.cellSupplierPhone.Text = Supplier.SPLandLine
                 Else
-                    If Suuplier.SPMobile <> "" Then
-                        PODetail.cellSupplierPhone.Text = Suuplier.SPMobile
+                    If Supplier.SPMobile <> "" Then
+                        PODetail.cellSupplierPhone.Text = Supplier.SPMobile
                     End If
                 End If
-                If Suuplier.TDTINNumber <> "" Then
-                    PODetail.cellSupplierVATTIN.Text = Suuplier.TDTINNumber
+                If Supplier.TDTINNumber <> "" Then
+                    PODetail.cellSupplierVATTIN.Text = Supplier.TDTINNumber
                 End If
                 salFlag = "13"
                 Dim TranDate As String = Format$(Print_TransactionDate, "yyyy-MM-dd")
-                Dim newtext As String() = TranDate.ToString.Split("-")
+                Dim DateParts As String() = TranDate.ToString.Split("-")
                 ' The yyyy-MM-dd parts are reversed into day/month/year order for display.
-                Dim newText1 As String = newtext(2) + "/" + newtext(1) + "/" + newtext(0)
-                PODetail.cellPODate.Text = newText1
-                PODetail.xtracellPODate.Text = newText1
+                Dim DisplayDate As String = DateParts(2) + "/" + DateParts(1) + "/" + DateParts(0)
+                PODetail.cellPODate.Text = DisplayDate
+                PODetail.xtracellPODate.Text = DisplayDate
                 ' With an abbreviation "AB", the number prints as "AB-S42". Without one, it prints
                 ' as "S42".
                 If Store.StoreAbbrevation <> "" Then

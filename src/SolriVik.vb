@@ -88,7 +88,7 @@ Public Class SolriVik
                 POItemTable.ReadXml(rsource)
                 ' The detail band's DataMember and every binding path below refer to "Products",
                 ' so the table must carry this name.
-                POItemTable.Tables(0).TableName() = "Products"
+                POItemTable.Tables(0).TableName = "Products"
                 salFlag = "7"
                 Store = New Store("StoreCode=" & Print_StoreCode, Con)
                 salFlag = "8"
@@ -172,8 +172,7 @@ Public Class SolriVik
                     PODetail.cellSupplierVATTIN.Text = Supplier.TDTINNumber
                 End If
                 salFlag = "13"
-                Dim TranDate As String = Format$(Print_TransactionDate, "yyyy-MM-dd")
-                Dim DateParts As String() = TranDate.ToString.Split("-")
+                Dim DateParts As String() = Format$(Print_TransactionDate, "yyyy-MM-dd").Split("-")
                 ' The yyyy-MM-dd parts are reversed into day/month/year order for display.
                 Dim DisplayDate As String = DateParts(2) + "/" + DateParts(1) + "/" + DateParts(0)
                 PODetail.cellPODate.Text = DisplayDate
